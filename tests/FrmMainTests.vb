@@ -16,6 +16,15 @@ Public Class FrmMainTests
         cbo.SelectedIndex = cbo.Items.IndexOf(strName)
     End Sub
 
+    ' The first running-gear set of the jobs, on a Dover Stag Pickup.
+    Private Sub FitFirstRunningGear(f As frmMain)
+        Pick(f.cboCar, "Dover Stag Pickup")
+        Pick(f.cboEngine, "432ci SHO V8")
+        Pick(f.cboSusp, "EtherX Rally")
+        Pick(f.cboBrakes, "4-Wheel Disc")
+        Pick(f.cboTires, "14in Rally")
+    End Sub
+
     Private Sub AssertTotals(f As frmMain, strPrice As String, strWeight As String)
         Assert.Equal(strPrice, f.lblTotalPrice.Text)
         Assert.Equal(strWeight, f.lblTotalWeight.Text)
@@ -60,11 +69,7 @@ Public Class FrmMainTests
     <Fact>
     Public Sub RunningGearAddsFractionPricesAndWeights()
         Using f As frmMain = OpenForm()
-            Pick(f.cboCar, "Dover Stag Pickup")
-            Pick(f.cboEngine, "432ci SHO V8")
-            Pick(f.cboSusp, "EtherX Rally")
-            Pick(f.cboBrakes, "4-Wheel Disc")
-            Pick(f.cboTires, "14in Rally")
+            FitFirstRunningGear(f)
             AssertTotals(f, "14727", "4661")
             Pick(f.cboEngine, "595ci V-10")
             Pick(f.cboSusp, "Sway Bars")
@@ -80,11 +85,7 @@ Public Class FrmMainTests
     <Fact>
     Public Sub ArmingAddsWeaponsAndACarChangeDropsLostMounts()
         Using f As frmMain = OpenForm()
-            Pick(f.cboCar, "Dover Stag Pickup")
-            Pick(f.cboEngine, "432ci SHO V8")
-            Pick(f.cboSusp, "EtherX Rally")
-            Pick(f.cboBrakes, "4-Wheel Disc")
-            Pick(f.cboTires, "14in Rally")
+            FitFirstRunningGear(f)
             Pick(f.cboTurret1, "50cal MG")
             Pick(f.cboTurret2, "Flamethrower")
             Pick(f.cboSide1, "30mm cannon")
