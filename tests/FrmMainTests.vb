@@ -55,13 +55,14 @@ Public Class FrmMainTests
             Assert.Equal("640 (minimum 160)", f.lblArmor.Text)
             Dim cboMounts() As ComboBox = {f.cboFront1, f.cboFront2, f.cboFront3, f.cboTurret1, f.cboTurret2,
                 f.cboSide1, f.cboSide2, f.cboRear1, f.cboRear2, f.cboDrop1, f.cboDrop2}
-            Assert.Equal("00011110010", String.Join("", cboMounts.Select(Function(c) If(c.Enabled, "1", "0"))))
+            Dim MountsEnabled = Function() String.Join("", cboMounts.Select(Function(c) If(c.Enabled, "1", "0")))
+            Assert.Equal("00011110010", MountsEnabled())
             AssertTotals(f, "7490", "4570")
 
             Pick(f.cboCar, "Clown Car")
             Assert.Equal("1630", f.lblCarPrice.Text)
             Assert.Equal("160 (minimum 40)", f.lblArmor.Text)
-            Assert.Equal("11000001000", String.Join("", cboMounts.Select(Function(c) If(c.Enabled, "1", "0"))))
+            Assert.Equal("11000001000", MountsEnabled())
             AssertTotals(f, "4180", "3237")
         End Using
     End Sub
